@@ -91,6 +91,15 @@ Public Class Form1
         TimerWDT.Enabled = False
     End Sub
 
+    Private Sub TimerWDT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerWDT.Tick
+        Dim left As Int64 = Convert.ToInt64(textBoxWDTLeft.Text) - TimerWDT.Interval
+        If left <= 0 Then
+            left = 0
+            TimerWDT.Enabled = False
+        End If
+        textBoxWDTLeft.Text = left.ToString()
+    End Sub
+
     Private Sub Form1_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         If SusiUnInit() = 0 Then
             MsgBox("SusiUnInit failed", MsgBoxStyle.OkOnly, "ERROR")
