@@ -99,10 +99,11 @@ Public Class Form1Tests
         StartWith("0", "1050")
         Tick()
         Assert.Equal((1050 - form.TimerWDT.Interval).ToString(), Box("textBoxWDTLeft").Text)
-        While form.TimerWDT.Enabled
+        For i = 1 To 10
             Tick()
-        End While
+        Next
         Assert.Equal("0", Box("textBoxWDTLeft").Text)
+        Assert.False(form.TimerWDT.Enabled)
     End Sub
 
     <Fact>
